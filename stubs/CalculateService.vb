@@ -1,6 +1,4 @@
 ' Stand-in for the Calculate web service that src/CalculateService.vb calls.
-Imports System.Web.Services
-
 <WebService(Namespace:="http://tempuri.org/")>
 Public Class CalculateService
     Inherits WebService
